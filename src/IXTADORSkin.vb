@@ -469,8 +469,9 @@ Public Class IXTADORSkin
     End Property
 
     ''' <summary>
-    ''' Returns the folder part including the trailing backslash, e.g. "C:\skins\blue.skn" gives
-    ''' "C:\skins\". With no backslash the result is "", so images are looked up by bare file name.
+    ''' Returns the folder part including the trailing backslash or slash, e.g. "C:\skins\blue.skn"
+    ''' gives "C:\skins\" and "/skins/blue.skn" gives "/skins/". With neither the result is "", so
+    ''' images are looked up by bare file name.
     ''' </summary>
     Private Function Trim_Filepath(ByVal strComplete_FilePath As String) As String
         ' Int16 holds lengths up to 32767; a longer path overflows here.
@@ -480,7 +481,7 @@ Public Class IXTADORSkin
         ' Scans backwards from the last character; Mid is 1-based, so the loop stops before
         ' position 0.
         While Not (Done Or intLength = 0)
-            If Mid(strComplete_FilePath, intLength, 1) = "\" Then
+            If Mid(strComplete_FilePath, intLength, 1) Like "[\/]" Then
                 Ret = Mid(strComplete_FilePath, 1, intLength)
                 Done = True
             End If

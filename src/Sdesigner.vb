@@ -411,7 +411,7 @@ Partial Public Class Sdesigner
     End Sub
 
     Private Sub picDesktop_Explorer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picDesktop_Explorer.Click
-        Display_Stats("Exporer Icon", picDesktop_Explorer, "desktop_Exporer0.jpg", "desktop_Exporer1.jpg")
+        Display_Stats("Exporer Icon", picDesktop_Explorer, "desktop_explorer0.jpg", "desktop_explorer1.jpg")
     End Sub
 
     Private Sub picDesktop_Terminal_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picDesktop_Terminal.Click
@@ -475,6 +475,42 @@ Partial Public Class Sdesigner
         txtTop.Text = "0"
         txtLeft.Text = "0"
         pnlStats.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Puts the skin's images on the Preview tab in their resting state, as the mouse handlers
+    ''' leave them.
+    ''' </summary>
+    Private Sub Download_Desktop_Images()
+
+        Preview.BackgroundImage = Skins(0)
+
+        SkinBox1.Image = Skins.imgFrameborders(1)
+        Skinbox2.Image = Skins.imgFrameborders(2)
+        Skinbox3.Image = Skins.imgFrameborders(3)
+        Skinbox4.Image = Skins.imgFrameborders(4)
+        Skinbox6.Image = Skins.imgFrameborders(6)
+        Skinbox7.Image = Skins.imgFrameborders(7)
+        Skinbox8.Image = Skins.imgFrameborders(8)
+        Skinbox9.Image = Skins.imgFrameborders(9)
+
+        btnClose.BackgroundImage = Skins.imgbtnClose(0)
+        btnMinimize.BackgroundImage = Skins.imgbtnMinimize(0)
+        btnSidebar.BackgroundImage = Skins.imgbtnSidebar(0)
+
+        picDesktop_Explorer.Image = Skins.imgIcon_Explorer(0)
+        picDesktop_Terminal.Image = Skins.imgIcon_Terminal(0)
+        picDesktop_Email.Image = Skins.imgIcon_Email(0)
+        picDesktop_Jukebox.Image = Skins.imgIcon_Jukebox(0)
+        picDesktop_Notes.Image = Skins.imgIcon_Notes(0)
+        picDesktop_Finance.Image = Skins.imgIcon_Finance(0)
+        picDesktop_PCQ.Image = Skins.imgIcon_PCQ(0)
+        picDesktop_Logoff.Image = Skins.imgIcon_Logoff(0)
+        picDesktop_Shutdown.Image = Skins.imgIcon_Shutdown(0)
+
+        picLoading_Back.Image = Skins.imgLoading_Bar(0)
+        picLoading_Front.Image = Skins.imgLoading_Bar(1)
+
     End Sub
 
     ' panel update on selection changed event
