@@ -58,8 +58,7 @@ Namespace UnvAdapter
         Public Function Read_Record(ByVal Items() As String) As Boolean
             Dim Line As String = Reader.ReadLine()
             If Line Is Nothing Then Return False
-            Dim Parts() As String = Line.Split(CChar(vbTab))
-            Array.Copy(Parts, Items, Math.Min(Parts.Length, Items.Length))
+            Tools.Tools.Parse_to_Array(Line, Items, vbTab)
             Return True
         End Function
 
