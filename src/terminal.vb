@@ -9,7 +9,8 @@ Partial Public Class terminal
 
     ''' <summary>
     ''' Paints the window in the skin's colours on its faded backdrop, the console's slider in the
-    ''' skin's slider colour, and shows a short console session.
+    ''' skin's slider colour, and shows a console session longer than the console can show, so it
+    ''' opens scrolled to its end with its slider in view.
     ''' </summary>
     Private Sub terminal_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         Me.BackgroundImage = Skins(1)
@@ -23,6 +24,9 @@ Partial Public Class terminal
         Console.Append(Console_Line("START", "scan.exe"))
         Console.Append(Console_Line("ALERT", "trace at 40%"))
         Console.Append(Console_Line("DGRAY", "idle"))
+        For Line As Integer = 1 To 30
+            Console.Append(Console_Line("", "session line " & Line))
+        Next
         Console.Append(Console_Line("", "session kept open"))
         Console.Append("Raw output is not formatted: a text longer than one console line is wrapped into as many lines as it takes.", False)
     End Sub

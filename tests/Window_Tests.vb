@@ -76,6 +76,9 @@ Public Class Window_Tests
             Same_Color(Skin.Forms.Backcolor, Window.BackColor)
             Same_Color(Skin.Sliders.Front, Window.Console.ForeColor)
             Assert.Contains("connect host7", Window.Console.Text)
+            Dim Stored_Lines As Integer = Window.Console.Text.Split({ControlChars.NewLine}, StringSplitOptions.None).Length - 1
+            Assert.True(Window.Console.Scroll_Value > 0)
+            Assert.Equal(Stored_Lines - Window.Console.Viewable_Lines, CInt(Window.Console.Scroll_Value))
             Assert.IsType(Of terminal)(Open(Designer, Designer.picDesktop_Terminal).Single())
         End Using
     End Sub
