@@ -255,8 +255,8 @@ Public Class IXTADORSkin
         PCQ.Slider_Front_Green = Color.FromArgb(0, 255, 0)
         PCQ.Slider_Front_Red = Color.FromArgb(255, 51, 0)
         PCQ.Query_Highlight_Blue = Color.FromArgb(30, 144, 255)
-        PCQ.Query_Highlight_Red = Color.FromArgb(0, 255, 0)
-        PCQ.Query_Highlight_Green = Color.FromArgb(255, 51, 0)
+        PCQ.Query_Highlight_Red = Color.FromArgb(255, 51, 0)
+        PCQ.Query_Highlight_Green = Color.FromArgb(0, 255, 0)
 
     End Sub
 
@@ -684,13 +684,12 @@ Public Class IXTADORSkin
         Dim strX(100) As String
         Dim Done As Boolean = False
 
-        Image_DIR = Trim_Filepath(Complete_File_Path)
         UnvObject.Encryption_Enabled = False
-        ' Image_DIR has already been changed above, even if the file cannot be opened or read.
         If UnvObject.Open_Read(Complete_File_Path) Then
             ' If the record cannot be read, every field keeps its current value and the method
             ' returns False.
             If UnvObject.Read_Record(strX) Then
+                Image_DIR = Trim_Filepath(Complete_File_Path)
                 ' Indices here must mirror the Add_Item order in Write_Skin: 3 backdrops (0-2), 8
                 ' frameborders (3-10), 2 loading bars (11-12), 9 buttons (13-21), 18 icons
                 ' (22-39), then 24 colours (40-63). Inserting or moving one item in either method

@@ -203,7 +203,7 @@ Partial Public Class Sdesigner
         If blnWindow_Task_Manager_VISIBLE = True Then
             btnSidebar.BackgroundImage = Skins.imgbtnSidebar(2)
         Else
-            btnSidebar.BackgroundImage = Skins.imgbtnSidebar(0)
+            btnSidebar.BackgroundImage = Skins.imgbtnSidebar(1)
         End If
     End Sub
 

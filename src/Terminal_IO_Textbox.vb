@@ -422,19 +422,18 @@ Public Class Terminal_IO_Textbox
                 If Lines(i).Contents <> "" Then
                     If Intelisense_Enabled Then
                         If Lines(i).Dont_Format Then
-                            RFTText &= RFTColor_Presets(RTFColors.Standard) & Lines(i).Contents.Replace("\", "\\") & "\par" & RFTColor_Presets(RTFColors.Peripheral) & ControlChars.NewLine
+                            RFTText &= RFTColor_Presets(RTFColors.Standard) & RTF_Text(Lines(i).Contents) & "\par" & RFTColor_Presets(RTFColors.Peripheral) & ControlChars.NewLine
                         Else
                             ' Only the contents take the line's colour; the separator and
-                            ' timestamp switch back to Peripheral. Backslashes in the contents are
-                            ' doubled so RTF reads them as text, while margin and timestamp are
-                            ' written as they are.
-                            RFTText &= Lines(i).Margin & FIELD_PARSE_KEY & RFTColor_Presets(Lines(i).Color_Code) & Lines(i).Contents.Replace("\", "\\") & RFTColor_Presets(RTFColors.Peripheral) & FIELD_PARSE_KEY & Lines(i).Timestamp & "\par" & ControlChars.NewLine
+                            ' timestamp switch back to Peripheral. RTF_Text escapes each field's
+                            ' backslashes and braces so RTF reads them as text.
+                            RFTText &= RTF_Text(Lines(i).Margin) & FIELD_PARSE_KEY & RFTColor_Presets(Lines(i).Color_Code) & RTF_Text(Lines(i).Contents) & RFTColor_Presets(RTFColors.Peripheral) & FIELD_PARSE_KEY & RTF_Text(Lines(i).Timestamp) & "\par" & ControlChars.NewLine
                         End If
                     Else
                         If Lines(i).Dont_Format Then
-                            RFTText &= RFTColor_Presets(RTFColors.Standard) & Lines(i).Contents.Replace("\", "\\") & "\par" & RFTColor_Presets(RTFColors.Standard) & ControlChars.NewLine
+                            RFTText &= RFTColor_Presets(RTFColors.Standard) & RTF_Text(Lines(i).Contents) & "\par" & RFTColor_Presets(RTFColors.Standard) & ControlChars.NewLine
                         Else
-                            RFTText &= Lines(i).Margin & FIELD_PARSE_KEY & RFTColor_Presets(RTFColors.Standard) & Lines(i).Contents.Replace("\", "\\") & RFTColor_Presets(RTFColors.Standard) & FIELD_PARSE_KEY & Lines(i).Timestamp & "\par" & ControlChars.NewLine
+                            RFTText &= RTF_Text(Lines(i).Margin) & FIELD_PARSE_KEY & RFTColor_Presets(RTFColors.Standard) & RTF_Text(Lines(i).Contents) & RFTColor_Presets(RTFColors.Standard) & FIELD_PARSE_KEY & RTF_Text(Lines(i).Timestamp) & "\par" & ControlChars.NewLine
                         End If
                     End If
                 End If
@@ -525,8 +524,9 @@ Public Class Terminal_IO_Textbox
 
                     For x = 0 To Lines.GetLength(0) - 1
 
-                        '// Check Data
-                        If Lines(x) <> "" Then
+                        '// Check Data And Range: as in Create_Line, a line is stored only when
+                        '// all its pieces fit below 5000 (the cut keeps at most 25000 characters)
+                        If Lines(x) <> "" And Max + (Math.Min(Len(Lines(x)), intTotal_length + 25000) - 1) \ intTotal_length < Me.Lines.GetLength(0) - 1 Then
 
                             '// Write MultiLine String
                             If Len(Lines(x)) <= intTotal_length Then
@@ -576,8 +576,8 @@ Public Class Terminal_IO_Textbox
 
             Else
 
-                '// Check Data
-                If strText <> "" Then
+                '// Check Data And Range
+                If strText <> "" And Max + (Math.Min(Len(strText), intTotal_length + 25000) - 1) \ intTotal_length < Lines.GetLength(0) - 1 Then
 
                     '// Write MultiLine String
                     If Len(strText) <= intTotal_length Then
@@ -625,6 +625,13 @@ Public Class Terminal_IO_Textbox
 #Region " Private Functions "
 
     ''' <summary>
+    ''' Text as RTF shows it as written: backslashes and braces are escaped.
+    ''' </summary>
+    Private Shared Function RTF_Text(ByVal strText As String) As String
+        Return strText.Replace("\", "\\").Replace("{", "\{").Replace("}", "\}")
+    End Function
+
+    ''' <summary>
     ''' Parses one fixed-width line into the next free slot. Nothing is stored when Max has reached
     ''' 5000 (the array has 5001 entries and the check is Max &lt; 5000), when the line is empty, or
     ''' when it lacks " // ".
@@ -647,11 +654,11 @@ Public Class Terminal_IO_Textbox
 
                     '// Assign Values
                     Lines(Max).Margin = Mid(strLine, 1, intMargin_Length)
-                    Lines(Max).Contents = Mid(strLine, intMargin_Length + Len(FIELD_PARSE_KEY), intContent_Length)
-                    ' With these constants Margin is Mid(1, 5), Contents is Mid(9, 65) and
-                    ' Timestamp is Mid(77, 17). Fields are cut by position, so the line must be
+                    Lines(Max).Contents = Mid(strLine, intMargin_Length + Len(FIELD_PARSE_KEY) + 1, intContent_Length)
+                    ' With these constants Margin is Mid(1, 5), Contents is Mid(10, 65) and
+                    ' Timestamp is Mid(79, 17). Fields are cut by position, so the line must be
                     ' column aligned; the key check only tests that " // " is present somewhere.
-                    Lines(Max).Timestamp = Mid(strLine, intMargin_Length + (Len(FIELD_PARSE_KEY) * 2) + intContent_Length - 1, intTime_Stamp_Length)
+                    Lines(Max).Timestamp = Mid(strLine, intMargin_Length + (Len(FIELD_PARSE_KEY) * 2) + intContent_Length + 1, intTime_Stamp_Length)
                     Lines(Max).Dont_Format = False
 
                     '// Parse For Color Code

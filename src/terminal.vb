@@ -32,11 +32,11 @@ Partial Public Class terminal
     End Sub
 
     ''' <summary>
-    ''' A line laid out in the columns that Terminal_IO_Textbox cuts: margin 1-5, contents 9-73 and
-    ''' timestamp 77-93.
+    ''' A line laid out in the columns that Terminal_IO_Textbox cuts: margin 1-5, contents 10-74 and
+    ''' timestamp from 79.
     ''' </summary>
     Friend Shared Function Console_Line(ByVal Margin As String, ByVal Contents As String) As String
-        Return Margin.PadRight(5) & " //" & (" " & Contents).PadRight(65) & " //" & Now.ToString(" HH:mm:ss")
+        Return Margin.PadRight(5) & " // " & Contents.PadRight(65) & " // " & Now.ToString("HH:mm:ss")
     End Function
 
 End Class

@@ -19,11 +19,13 @@ Public Class Skin_Tests
     <InlineData(True)>
     <InlineData(False)>
     Public Sub Load_Skin_of_an_empty_or_missing_file_fails_and_changes_nothing(ByVal File_Exists As Boolean)
-        If File_Exists Then File.WriteAllText(Folder & "bad.shx", "")
+        Directory.CreateDirectory(Folder & "other")
+        If File_Exists Then File.WriteAllText(Folder & "other/bad.shx", "")
         Dim Target As New IXTADORSkin
-        Assert.False(Target.Load_Skin(Folder & "bad.shx"))
-        Same_Color(Color.MidnightBlue, Target.Labels.Back)
-        Assert.Equal("desktop0.jpg", Target.Backdrop_Desktop(0))
+        Assert.True(Target.Load_Skin(Skin_Path))
+        Assert.False(Target.Load_Skin(Folder & "other/bad.shx"))
+        Same_Color(Skin.Labels.Back, Target.Labels.Back)
+        Assert.Equal("desktop0.jpg", Image_Name(Target(0)))
     End Sub
 
     <Theory>

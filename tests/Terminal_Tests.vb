@@ -32,7 +32,15 @@ Public Class Terminal_Tests
     <InlineData("DGRAY")>
     Public Sub TOPIC_and_DGRAY_lines_get_a_blank_margin(ByVal Margin As String)
         Console.Append(terminal.Console_Line(Margin, "contents"))
-        Assert.StartsWith(Space(5) & " //  contents", Console.Text)
+        Assert.StartsWith(Space(5) & " // contents", Console.Text)
+    End Sub
+
+    <Fact>
+    Public Sub A_line_is_cut_at_its_columns_and_shows_braces_and_backslashes_as_written()
+        Dim Line As String = terminal.Console_Line("C:\", "{x} in C:\dir")
+        Console.Append(Line)
+        Assert.Equal(Line & ControlChars.NewLine, Console.Text)
+        Assert.StartsWith("C:\   // {x} in C:\dir ", Console.Controls.OfType(Of RichTextBox).Single().Lines(0))
     End Sub
 
     <Fact>
@@ -48,6 +56,14 @@ Public Class Terminal_Tests
         Assert.Equal({93, 93, 14}, Lines.Select(Function(Line) Line.Length))
         Console.ResetText()
         Assert.Equal("", Console.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Raw_lines_past_5000_are_dropped()
+        For Append_Count As Integer = 1 To 5
+            Console.Append(String.Join(vbLf, Enumerable.Repeat("x", 1001)), False)
+        Next
+        Assert.Equal(5000, Console.Text.Split({ControlChars.NewLine}, StringSplitOptions.RemoveEmptyEntries).Length)
     End Sub
 
     <Fact>
