@@ -524,9 +524,8 @@ Public Class Terminal_IO_Textbox
 
                     For x = 0 To Lines.GetLength(0) - 1
 
-                        '// Check Data And Range: as in Create_Line, a line is stored only when
-                        '// all its pieces fit below 5000 (the cut keeps at most 25000 characters)
-                        If Lines(x) <> "" And Max + (Math.Min(Len(Lines(x)), intTotal_length + 25000) - 1) \ intTotal_length < Me.Lines.GetLength(0) - 1 Then
+                        '// Check Data And Range
+                        If Lines(x) <> "" And Raw_Line_Fits(Lines(x)) Then
 
                             '// Write MultiLine String
                             If Len(Lines(x)) <= intTotal_length Then
@@ -577,7 +576,7 @@ Public Class Terminal_IO_Textbox
             Else
 
                 '// Check Data And Range
-                If strText <> "" And Max + (Math.Min(Len(strText), intTotal_length + 25000) - 1) \ intTotal_length < Lines.GetLength(0) - 1 Then
+                If strText <> "" And Raw_Line_Fits(strText) Then
 
                     '// Write MultiLine String
                     If Len(strText) <= intTotal_length Then
@@ -629,6 +628,14 @@ Public Class Terminal_IO_Textbox
     ''' </summary>
     Private Shared Function RTF_Text(ByVal strText As String) As String
         Return strText.Replace("\", "\\").Replace("{", "\{").Replace("}", "\}")
+    End Function
+
+    ''' <summary>
+    ''' As in Create_Line, raw text is stored only when all the pieces Append wraps it into fit
+    ''' below 5000; Append's cut keeps at most 25000 characters after the first piece.
+    ''' </summary>
+    Private Function Raw_Line_Fits(ByVal strText As String) As Boolean
+        Return Max + (Math.Min(Len(strText), intTotal_length + 25000) - 1) \ intTotal_length < Lines.GetLength(0) - 1
     End Function
 
     ''' <summary>
