@@ -10,7 +10,7 @@ Public Class Terminal_IO_Textbox
 #Region " IO Color Enums "
 
     ''' <summary>
-    ''' Values index RFTColor_Presets, so this order must match the presets set in Load.
+    ''' Values index RTFColor_Presets, so this order must match the presets set in Load.
     ''' </summary>
     Public Enum RTFColors
         Standard = 0
@@ -31,7 +31,7 @@ Public Class Terminal_IO_Textbox
         Public Timestamp As String
         Public Contents As String
         ''' <summary>
-        ''' Holds an RTFColors value and is used as an index into RFTColor_Presets, so it must stay
+        ''' Holds an RTFColors value and is used as an index into RTFColor_Presets, so it must stay
         ''' within 0 to 6.
         ''' </summary>
         Public Color_Code As Short
@@ -78,14 +78,14 @@ Public Class Terminal_IO_Textbox
 
 #Region " RTF Parsing Codes "
 
-    Private RFTColor_Presets(6) As String
+    Private RTFColor_Presets(6) As String
     ''' <summary>
-    ''' This initialiser runs before Load fills RFTColor_Presets, so element 1 is Nothing here and
+    ''' This initialiser runs before Load fills RTFColor_Presets, so element 1 is Nothing here and
     ''' adds nothing. Reload appends \cf2 after the header itself. The empty first \colortbl entry
     ''' makes \cf0 the default colour.
     ''' </summary>
     Private RTFHeader As String = ("{\rtf1\ansi\ansicpg1252\deff0\deflang1033{\fonttbl{\f0\fmodern\fprq1\fcharset0 Courier New;}}" + ControlChars.NewLine + "{\colortbl ;\red0\green153\blue255;\red153\green153\blue153;\red245\green245\blue245;" + _
-                                  "\red255\green102\blue0;\red255\green153\blue0;\red255\green255\blue0;\red0\green255\blue0;}" + ControlChars.NewLine + "\viewkind4\uc1\pard\f0\fs20 " + RFTColor_Presets(1))
+                                  "\red255\green102\blue0;\red255\green153\blue0;\red255\green255\blue0;\red0\green255\blue0;}" + ControlChars.NewLine + "\viewkind4\uc1\pard\f0\fs20 " + RTFColor_Presets(1))
 
 #End Region
 
@@ -105,17 +105,17 @@ Public Class Terminal_IO_Textbox
     Private Sub Terminal_IO_Textbox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '// Initialize RTF Colors
-        RFTColor_Presets(0) = "\cf3"
+        RTFColor_Presets(0) = "\cf3"
         ' Each index equals an RTFColors value and picks a \colortbl entry: Standard \cf3
         ' (245,245,245), Peripheral \cf2 (153,153,153), Command \cf1 (0,153,255), Malfunction \cf4
         ' (255,102,0), Return_Query \cf5 (255,153,0), Launch_External \cf6 (255,255,0),
         ' Alert_Abort \cf7 (0,255,0).
-        RFTColor_Presets(1) = "\cf2"
-        RFTColor_Presets(2) = "\cf1"
-        RFTColor_Presets(3) = "\cf4"
-        RFTColor_Presets(4) = "\cf5"
-        RFTColor_Presets(5) = "\cf6"
-        RFTColor_Presets(6) = "\cf7"
+        RTFColor_Presets(1) = "\cf2"
+        RTFColor_Presets(2) = "\cf1"
+        RTFColor_Presets(3) = "\cf4"
+        RTFColor_Presets(4) = "\cf5"
+        RTFColor_Presets(5) = "\cf6"
+        RTFColor_Presets(6) = "\cf7"
 
         '// Align components for display
         txtOutput.Top = 0
@@ -410,7 +410,7 @@ Public Class Terminal_IO_Textbox
 
         ' Every call rebuilds the RTF for all stored lines from scratch, skipping lines whose
         ' Contents are empty.
-        Dim RFTText As String = RTFHeader & RFTColor_Presets(1)
+        Dim RTFText As String = RTFHeader & RTFColor_Presets(1)
 
         '// Draw Lines
         If Me.Max > 0 Then
@@ -422,18 +422,18 @@ Public Class Terminal_IO_Textbox
                 If Lines(i).Contents <> "" Then
                     If Intelisense_Enabled Then
                         If Lines(i).Dont_Format Then
-                            RFTText &= RFTColor_Presets(RTFColors.Standard) & RTF_Text(Lines(i).Contents) & "\par" & RFTColor_Presets(RTFColors.Peripheral) & ControlChars.NewLine
+                            RTFText &= RTFColor_Presets(RTFColors.Standard) & RTF_Escape(Lines(i).Contents) & "\par" & RTFColor_Presets(RTFColors.Peripheral) & ControlChars.NewLine
                         Else
                             ' Only the contents take the line's colour; the separator and
-                            ' timestamp switch back to Peripheral. RTF_Text escapes each field's
+                            ' timestamp switch back to Peripheral. RTF_Escape escapes each field's
                             ' backslashes and braces so RTF reads them as text.
-                            RFTText &= RTF_Text(Lines(i).Margin) & FIELD_PARSE_KEY & RFTColor_Presets(Lines(i).Color_Code) & RTF_Text(Lines(i).Contents) & RFTColor_Presets(RTFColors.Peripheral) & FIELD_PARSE_KEY & RTF_Text(Lines(i).Timestamp) & "\par" & ControlChars.NewLine
+                            RTFText &= RTF_Escape(Lines(i).Margin) & FIELD_PARSE_KEY & RTFColor_Presets(Lines(i).Color_Code) & RTF_Escape(Lines(i).Contents) & RTFColor_Presets(RTFColors.Peripheral) & FIELD_PARSE_KEY & RTF_Escape(Lines(i).Timestamp) & "\par" & ControlChars.NewLine
                         End If
                     Else
                         If Lines(i).Dont_Format Then
-                            RFTText &= RFTColor_Presets(RTFColors.Standard) & RTF_Text(Lines(i).Contents) & "\par" & RFTColor_Presets(RTFColors.Standard) & ControlChars.NewLine
+                            RTFText &= RTFColor_Presets(RTFColors.Standard) & RTF_Escape(Lines(i).Contents) & "\par" & RTFColor_Presets(RTFColors.Standard) & ControlChars.NewLine
                         Else
-                            RFTText &= RTF_Text(Lines(i).Margin) & FIELD_PARSE_KEY & RFTColor_Presets(RTFColors.Standard) & RTF_Text(Lines(i).Contents) & RFTColor_Presets(RTFColors.Standard) & FIELD_PARSE_KEY & RTF_Text(Lines(i).Timestamp) & "\par" & ControlChars.NewLine
+                            RTFText &= RTF_Escape(Lines(i).Margin) & FIELD_PARSE_KEY & RTFColor_Presets(RTFColors.Standard) & RTF_Escape(Lines(i).Contents) & RTFColor_Presets(RTFColors.Standard) & FIELD_PARSE_KEY & RTF_Escape(Lines(i).Timestamp) & "\par" & ControlChars.NewLine
                         End If
                     End If
                 End If
@@ -441,12 +441,12 @@ Public Class Terminal_IO_Textbox
             Next
 
             '// End File
-            RFTText &= "}"
+            RTFText &= "}"
 
         End If
 
         '// Display Lines
-        txtOutput.Rtf = RFTText
+        txtOutput.Rtf = RTFText
 
     End Sub
 
@@ -626,7 +626,7 @@ Public Class Terminal_IO_Textbox
     ''' <summary>
     ''' Text as RTF shows it as written: backslashes and braces are escaped.
     ''' </summary>
-    Private Shared Function RTF_Text(ByVal strText As String) As String
+    Private Shared Function RTF_Escape(ByVal strText As String) As String
         Return strText.Replace("\", "\\").Replace("{", "\{").Replace("}", "\}")
     End Function
 
