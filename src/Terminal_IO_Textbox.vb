@@ -277,10 +277,9 @@ Public Class Terminal_IO_Textbox
             If Me.Max > 0 Then
 
                 '// Get Percent Scrolled
-                Dim slider_ As Short = slider.Top
                 ' Thumb position over the free track length. With 100 lines, 25 viewable and the
                 ' thumb halfway, 0.5 * 75 = 37.5 rounds to 38 as the first visible line.
-                Dim percent As Double = slider_ / (pnlSlider.Height - slider.Height)
+                Dim percent As Double = slider.Top / (pnlSlider.Height - slider.Height)
 
                 '// If Scrolled To Top
                 If percent <= 0 Then
