@@ -643,25 +643,22 @@ Partial Public Class Sdesigner
     ''' or is empty, path is never assigned and Nothing is returned.
     ''' </summary>
     Private Function Trim_Filepath(ByVal strComplete_FilePath As String) As String
-        Dim servername As Boolean
-        ' holder is a Short, so paths longer than 32767 characters overflow it.
-        Dim holder As Short
+        Dim Done As Boolean
+        ' intLength is a Short, so paths longer than 32767 characters overflow it.
+        Dim intLength As Short
         Dim path As String
 
-        With Me
+        intLength = Len(strComplete_FilePath)
+        ' Done stops the loop at the first backslash found from the right.
+        Do Until Done Or intLength = 0
+            If Mid(strComplete_FilePath, intLength, 1) = "\" Then
+                ' Mid is 1-based, so taking intLength characters keeps the backslash itself.
+                path = Mid(strComplete_FilePath, 1, intLength)
+                Done = True
+            End If
 
-            holder = Len(strComplete_FilePath)
-            ' servername stops the loop at the first backslash found from the right.
-            Do Until servername Or holder = 0
-                If Mid(strComplete_FilePath, holder, 1) = "\" Then
-                    ' Mid is 1-based, so taking holder characters keeps the backslash itself.
-                    path = Mid(strComplete_FilePath, 1, holder)
-                    servername = True
-                End If
-
-                holder -= 1
-            Loop
-        End With
+            intLength -= 1
+        Loop
         Return path
     End Function
 
