@@ -681,101 +681,101 @@ Public Class IXTADORSkin
         Dim UnvObject As New UnvAdapter.UnvAdapter("*SECRET_KEY_PLACEHOLDER*")
         Dim rsFile As New Skin_Container
         ' 101 slots; a skin written by Write_Skin fills only 0-63.
-        Dim strX(100) As String
+        Dim strItems(100) As String
         Dim Done As Boolean = False
 
         UnvObject.Encryption_Enabled = False
         If UnvObject.Open_Read(Complete_File_Path) Then
             ' If the record cannot be read, every field keeps its current value and the method
             ' returns False.
-            If UnvObject.Read_Record(strX) Then
+            If UnvObject.Read_Record(strItems) Then
                 Image_DIR = Trim_Filepath(Complete_File_Path)
                 ' Indices here must mirror the Add_Item order in Write_Skin: 3 backdrops (0-2), 8
                 ' frameborders (3-10), 2 loading bars (11-12), 9 buttons (13-21), 18 icons
                 ' (22-39), then 24 colours (40-63). Inserting or moving one item in either method
                 ' shifts every later index.
-                Backdrop_Desktop(0) = strX(0)
-                Backdrop_Desktop(1) = strX(1)
-                Backdrop_NonDither = strX(2)
+                Backdrop_Desktop(0) = strItems(0)
+                Backdrop_Desktop(1) = strItems(1)
+                Backdrop_NonDither = strItems(2)
                 'Add Frameborders
-                Frameborders(1) = strX(3)
-                Frameborders(2) = strX(4)
-                Frameborders(3) = strX(5)
-                Frameborders(4) = strX(6)
-                Frameborders(6) = strX(7)
-                Frameborders(7) = strX(8)
-                Frameborders(8) = strX(9)
-                Frameborders(9) = strX(10)
+                Frameborders(1) = strItems(3)
+                Frameborders(2) = strItems(4)
+                Frameborders(3) = strItems(5)
+                Frameborders(4) = strItems(6)
+                Frameborders(6) = strItems(7)
+                Frameborders(7) = strItems(8)
+                Frameborders(8) = strItems(9)
+                Frameborders(9) = strItems(10)
                 'Add Loading Bar
-                Loading_Bar(0) = strX(11)
-                Loading_Bar(1) = strX(12)
+                Loading_Bar(0) = strItems(11)
+                Loading_Bar(1) = strItems(12)
                 'Add Window/ToolBar Buttons
-                btnClose(0) = strX(13)
-                btnMinimize(0) = strX(14)
-                btnSidebar(0) = strX(15)
-                btnClose(1) = strX(16)
-                btnMinimize(1) = strX(17)
-                btnSidebar(1) = strX(18)
-                btnClose(2) = strX(19)
-                btnMinimize(2) = strX(20)
-                btnSidebar(2) = strX(21)
+                btnClose(0) = strItems(13)
+                btnMinimize(0) = strItems(14)
+                btnSidebar(0) = strItems(15)
+                btnClose(1) = strItems(16)
+                btnMinimize(1) = strItems(17)
+                btnSidebar(1) = strItems(18)
+                btnClose(2) = strItems(19)
+                btnMinimize(2) = strItems(20)
+                btnSidebar(2) = strItems(21)
 
                 'Add Desktop
-                Icon_Explorer(0) = strX(22)
-                Icon_Terminal(0) = strX(23)
-                Icon_Email(0) = strX(24)
-                Icon_Jukebox(0) = strX(25)
-                Icon_Notes(0) = strX(26)
-                Icon_Finance(0) = strX(27)
-                Icon_PCQ(0) = strX(28)
-                Icon_Logoff(0) = strX(29)
-                Icon_Shutdown(0) = strX(30)
+                Icon_Explorer(0) = strItems(22)
+                Icon_Terminal(0) = strItems(23)
+                Icon_Email(0) = strItems(24)
+                Icon_Jukebox(0) = strItems(25)
+                Icon_Notes(0) = strItems(26)
+                Icon_Finance(0) = strItems(27)
+                Icon_PCQ(0) = strItems(28)
+                Icon_Logoff(0) = strItems(29)
+                Icon_Shutdown(0) = strItems(30)
 
-                Icon_Explorer(1) = strX(31)
-                Icon_Terminal(1) = strX(32)
-                Icon_Email(1) = strX(33)
-                Icon_Jukebox(1) = strX(34)
-                Icon_Notes(1) = strX(35)
-                Icon_Finance(1) = strX(36)
-                Icon_PCQ(1) = strX(37)
-                Icon_Logoff(1) = strX(38)
-                Icon_Shutdown(1) = strX(39)
+                Icon_Explorer(1) = strItems(31)
+                Icon_Terminal(1) = strItems(32)
+                Icon_Email(1) = strItems(33)
+                Icon_Jukebox(1) = strItems(34)
+                Icon_Notes(1) = strItems(35)
+                Icon_Finance(1) = strItems(36)
+                Icon_PCQ(1) = strItems(37)
+                Icon_Logoff(1) = strItems(38)
+                Icon_Shutdown(1) = strItems(39)
 
                 'Add Textboxes
-                Text.Back = rsFile.cString_to_Color(strX(40))
-                Text.Fore = rsFile.cString_to_Color(strX(41))
-                Text.Back_Locked = rsFile.cString_to_Color(strX(42))
-                Text.Fore_Locked = rsFile.cString_to_Color(strX(43))
-                Text.Back_Highlighted = rsFile.cString_to_Color(strX(44))
-                Text.Fore_Highlighted = rsFile.cString_to_Color(strX(45))
+                Text.Back = rsFile.cString_to_Color(strItems(40))
+                Text.Fore = rsFile.cString_to_Color(strItems(41))
+                Text.Back_Locked = rsFile.cString_to_Color(strItems(42))
+                Text.Fore_Locked = rsFile.cString_to_Color(strItems(43))
+                Text.Back_Highlighted = rsFile.cString_to_Color(strItems(44))
+                Text.Fore_Highlighted = rsFile.cString_to_Color(strItems(45))
 
                 'Add Labels
-                Labels.Back = rsFile.cString_to_Color(strX(46))
-                Labels.Fore = rsFile.cString_to_Color(strX(47))
-                Labels.Back_Highlight = rsFile.cString_to_Color(strX(48))
-                Labels.Fore_Highlight = rsFile.cString_to_Color(strX(49))
+                Labels.Back = rsFile.cString_to_Color(strItems(46))
+                Labels.Fore = rsFile.cString_to_Color(strItems(47))
+                Labels.Back_Highlight = rsFile.cString_to_Color(strItems(48))
+                Labels.Fore_Highlight = rsFile.cString_to_Color(strItems(49))
 
                 'Add Sliders
-                Sliders.Back = rsFile.cString_to_Color(strX(50))
-                Sliders.Front = rsFile.cString_to_Color(strX(51))
+                Sliders.Back = rsFile.cString_to_Color(strItems(50))
+                Sliders.Front = rsFile.cString_to_Color(strItems(51))
 
                 'Add Listboxes
-                List_Boxes.Back = rsFile.cString_to_Color(strX(52))
-                List_Boxes.Fore = rsFile.cString_to_Color(strX(53))
+                List_Boxes.Back = rsFile.cString_to_Color(strItems(52))
+                List_Boxes.Fore = rsFile.cString_to_Color(strItems(53))
 
                 'Add Label Other (Text for Forms & Panels)
-                Forms.Backcolor = rsFile.cString_to_Color(strX(54))
-                Forms.Forecolor = rsFile.cString_to_Color(strX(55))
+                Forms.Backcolor = rsFile.cString_to_Color(strItems(54))
+                Forms.Forecolor = rsFile.cString_to_Color(strItems(55))
 
                 'Add Buttons
-                Parent_Buttons.Back = rsFile.cString_to_Color(strX(56))
-                Parent_Buttons.Fore = rsFile.cString_to_Color(strX(57))
-                Parent_Buttons.Back_Highlight = rsFile.cString_to_Color(strX(58))
-                Parent_Buttons.Fore_Highlight = rsFile.cString_to_Color(strX(59))
-                Child_Buttons.Back = rsFile.cString_to_Color(strX(60))
-                Child_Buttons.Fore = rsFile.cString_to_Color(strX(61))
-                Child_Buttons.Back_Highlight = rsFile.cString_to_Color(strX(62))
-                Child_Buttons.Fore_Highlight = rsFile.cString_to_Color(strX(63))
+                Parent_Buttons.Back = rsFile.cString_to_Color(strItems(56))
+                Parent_Buttons.Fore = rsFile.cString_to_Color(strItems(57))
+                Parent_Buttons.Back_Highlight = rsFile.cString_to_Color(strItems(58))
+                Parent_Buttons.Fore_Highlight = rsFile.cString_to_Color(strItems(59))
+                Child_Buttons.Back = rsFile.cString_to_Color(strItems(60))
+                Child_Buttons.Fore = rsFile.cString_to_Color(strItems(61))
+                Child_Buttons.Back_Highlight = rsFile.cString_to_Color(strItems(62))
+                Child_Buttons.Fore_Highlight = rsFile.cString_to_Color(strItems(63))
 
                 ' PCQ colours and Labels.Back_Transparent are not part of the file, so they keep
                 ' whatever they held before the load.
