@@ -46,14 +46,14 @@ Public Class Terminal_IO_Textbox
 
 #Region " Constants "
 
-    Private Const intContent_Length As Short = 65
+    Friend Const intContent_Length As Short = 65
     Private Const intTime_Stamp_Length As Short = 17
-    Private Const intMargin_Length As Short = 5
+    Friend Const intMargin_Length As Short = 5
     ''' <summary>
     ''' Wrap width for text added with blnSingle_Line set to False.
     ''' </summary>
     Private Const intTotal_length As Short = 93
-    Private Const FIELD_PARSE_KEY As String = " // "
+    Friend Const FIELD_PARSE_KEY As String = " // "
     ''' <summary>
     ''' Assumed pixel height of one rendered line; used for the visible line count, the scroll
     ''' offset and the text box height.

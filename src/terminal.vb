@@ -36,7 +36,8 @@ Partial Public Class terminal
     ''' timestamp from 79.
     ''' </summary>
     Friend Shared Function Console_Line(ByVal Margin As String, ByVal Contents As String) As String
-        Return Margin.PadRight(5) & " // " & Contents.PadRight(65) & " // " & Now.ToString("HH:mm:ss")
+        Return Margin.PadRight(Terminal_IO_Textbox.intMargin_Length) & Terminal_IO_Textbox.FIELD_PARSE_KEY & _
+               Contents.PadRight(Terminal_IO_Textbox.intContent_Length) & Terminal_IO_Textbox.FIELD_PARSE_KEY & Now.ToString("HH:mm:ss")
     End Function
 
 End Class
